@@ -164,10 +164,10 @@ Partial Public Class Form1
 #Region "API STOOF AND SCHEDULING"
     ''' <summary>
     ''' Field initializers run in textual order before the constructor body, so this must stay above
-    ''' AppPathOnly, which reads it. On the Compact Framework CodeBase holds the full path of the
-    ''' running executable.
+    ''' AppPathOnly, which reads it. CodeBase is a file URI on the desktop framework, so its LocalPath
+    ''' is taken: the plain full path of the running executable.
     ''' </summary>
-    Dim FullAppName As String = System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase
+    Dim FullAppName As String = New Uri(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase).LocalPath
     ''' <summary>
     ''' Path.GetDirectoryName drops only the file name, so this is the folder holding the
     ''' executable, without a trailing separator.
@@ -189,7 +189,7 @@ Partial Public Class Form1
     ''' POWER_ constants below. The return value is a Win32 error code, where zero means success.
     ''' </summary>
     Declare Function SetSystemPowerState Lib "Coredll.dll" ( _
-        ByVal pwrState As String, ByVal pwrStateFlags As Int32, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal pwrState As String, ByVal pwrStateFlags As Int32, _
         ByVal Options As Int32) As Int32
     ''' <summary>
     ''' The low word is the left channel and the high word the right, each from &amp;H0 (silent) to

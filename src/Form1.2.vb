@@ -401,7 +401,7 @@ Partial Public Class Form1
         'ProgressBar1
         '
         Me.ProgressBar1.Location = New System.Drawing.Point(92, 127)
-        Me.ProgressBar1.Maximum = 336
+        Me.ProgressBar1.Maximum = 672
         Me.ProgressBar1.Name = "ProgressBar1"
         Me.ProgressBar1.Size = New System.Drawing.Size(128, 16)
         '
