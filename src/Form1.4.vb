@@ -290,10 +290,11 @@ Exithandler:
         myKey.Close()
         myReg.Close()
         ' Launches started by the schedule or at startup exit right after rebooking and leave no
-        ' window open.
+        ' window open. The exit waits until Load has returned: Mono disposes the window at once,
+        ' and creating it then fails.
         If ScheduledStart = True Or StartupStart = True Then
             Timer1.Dispose()
-            Application.Exit()
+            BeginInvoke(New MethodInvoker(AddressOf Application.Exit))
         End If
         Cursor.Current = Cursors.Default
     End Sub

@@ -135,10 +135,10 @@ SomethingFound:
         key.Close()
         baseKey.Close()
         ' When started by the system, by the "StartUp" or "AppRunAtTime" argument, the app quits
-        ' after scheduling the next run.
+        ' after scheduling the next run: the main window is closing, which ends it. Application.Exit
+        ' here would raise this event again (Mono does), recursing until the stack overflows.
         If ScheduledStart Or StartupStart Then
             Timer1.Dispose()
-            Application.Exit()
         End If
         Cursor.Current = Cursors.Default
     End Sub
