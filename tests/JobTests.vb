@@ -145,7 +145,6 @@ Public Class JobTests
             StateAtBox.Clear()
             Using proxy As New ProxyListener
                 RunLoop(Sub() Module1.Main(New String() {"AppRunAtTime"}))
-                Module1.ScheduledStart = False
                 Assert.Equal(mode = "Data On", proxy.RequestLine = "GET http://0.0.0.0/ HTTP/1.1")
             End Using
             Dim after = State()
