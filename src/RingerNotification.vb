@@ -120,9 +120,9 @@ Public Class RingerNotification
 
     Public Shared Function RestoreSound() As Boolean
 
-        Dim X As UInt32
+        Dim X As Integer
 
-        X = CUInt(SndSetSound(SoundEvent.All, mOldSoundFileInfo, True))
+        X = SndSetSound(SoundEvent.All, mOldSoundFileInfo, True)
 
         'X = 0, function success
         If X <> 0 Then
@@ -135,10 +135,10 @@ Public Class RingerNotification
 
     Public Shared Function GetCurrentSoundType(ByRef SoundType As RingerNotification.SoundType) As Boolean
 
-        Dim X As UInt32
+        Dim X As Integer
         Dim mCurrentSoundInfo As New SNDFILEINFO
 
-        X = CUInt(SndGetSound(SoundEvent.All, mCurrentSoundInfo))
+        X = SndGetSound(SoundEvent.All, mCurrentSoundInfo)
         ' SoundType is assigned even when the call fails, so check the return value before using
         ' it.
         SoundType = mCurrentSoundInfo.SstType

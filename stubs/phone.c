@@ -45,14 +45,15 @@ static void load(void)
     fclose(f);
 }
 
-static void save(void)
+/* Returns 0 when the state can't be kept. */
+static int save(void)
 {
     FILE *f = fopen(state_path(), "w");
     if (!f)
-        return;
+        return 0;
     for (int i = 0; i < count; i++)
         fprintf(f, "%s=%s\n", keys[i], values[i]);
-    fclose(f);
+    return fclose(f) == 0;
 }
 
 static int find(const char *key)
@@ -216,8 +217,7 @@ int SndSetSound(int event, const SNDFILEINFO *info, int suppress_ui)
     load();
     set_number("ringer_type", "%ld", info->sstType);
     set("ringer_file", path);
-    save();
-    return 0;
+    return save() ? 0 : E_FAIL;
 }
 
 int SndGetSound(int event, SNDFILEINFO *info)

@@ -230,6 +230,11 @@ Public Class JobTests
         Assert.True(RingerNotification.GetCurrentSoundType(current))
         Assert.Equal(RingerNotification.SoundType.File, current)
         Assert.Equal("\Windows\ring.wav", StateOf("ringer_file"))
+        ' A phone that holds no ringer, or can't keep one, answers with a negative error code.
+        SetState()
+        Assert.False(RingerNotification.GetCurrentSoundType(current))
+        Environment.SetEnvironmentVariable("DEVICE_STATE", Path.Combine(StatePath, "missing"))
+        Assert.False(RingerNotification.RestoreSound())
     End Sub
 
     <Fact>
