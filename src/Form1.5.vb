@@ -215,7 +215,7 @@ SomethingFound:
         RING.SetRingerOn()
         waveOutSetVolume(IntPtr.Zero, Volumes.HIGH)
         PState = AppPathOnly + "\alarm_2.wav"
-        WCE_PlaySound(PState, IntPtr.Zero, Flags.SND_LOOP)
+        WCE_PlaySound(PState, IntPtr.Zero, Flags.SND_LOOP Or Flags.SND_ASYNC)
         If MsgBox("TProfiler Alarm!!!", MsgBoxStyle.OkOnly, "Alarm") = MsgBoxResult.Ok Then
             PState = AppPathOnly + "\alarm_2.wav"
             ' SND_SYNC is 0, so this is the same as SND_ASYNC alone. A new play call replaces the

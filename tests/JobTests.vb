@@ -156,7 +156,8 @@ Public Class JobTests
             Assert.Equal("Normal", StoredMode)
             If mode = "Alarm" Then
                 Assert.Equal({"Alarm"}, Captions)
-                Assert.Equal("8", StateAtBox(0)("sound_flags"))
+                ' Looping, and asynchronous, or the play never returns to show the box.
+                Assert.Equal("9", StateAtBox(0)("sound_flags"))
             Else
                 Assert.Empty(Captions)
             End If
