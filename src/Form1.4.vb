@@ -260,6 +260,7 @@ Partial Public Class Form1
         Else
             Label7.Text = "Disabled."
             Cursor.Current = Cursors.Default
+            If Not myKey Is Nothing Then myKey.Close()
             Exit Sub
         End If
         ' Reaching here means no checked row falls due within the next week. Any booked wake is
@@ -269,6 +270,7 @@ Partial Public Class Form1
         MenuItem3.Checked = False
         CheckBox1.Checked = False
         Cursor.Current = Cursors.Default
+        If Not myKey Is Nothing Then myKey.Close()
 
         Exit Sub
 Exithandler:
@@ -282,7 +284,7 @@ Exithandler:
         ' Store the mode before booking the wake, so the launch at ScheduleDate finds it in the
         ' registry.
         If myKey Is Nothing Then
-            myReg.CreateSubKey(RegKey)
+            myReg.CreateSubKey(RegKey).Close()
             myKey = myReg.OpenSubKey(RegKey, True)
         End If
         myKey.SetValue("", NMode)

@@ -109,12 +109,14 @@ Partial Public Class Form1
         Else
             Label7.Text = "Disabled."
             Cursor.Current = Cursors.Default
+            If Not key Is Nothing Then key.Close()
             Exit Sub
         End If
         ' Reached only when no slot matched in the week. The registry and the scheduled start are
         ' left unchanged.
         Label7.Text = "No Schedule."
         Cursor.Current = Cursors.Default
+        If Not key Is Nothing Then key.Close()
         Exit Sub
 SomethingFound:
         ProgressBar1.Visible = False
@@ -125,7 +127,7 @@ SomethingFound:
             Label7.Text = "Disabled."
         End If
         If key Is Nothing Then
-            baseKey.CreateSubKey(RegKey)
+            baseKey.CreateSubKey(RegKey).Close()
             key = baseKey.OpenSubKey(RegKey, True)
         End If
         ' The default (unnamed) value holds the profile for the next change.
