@@ -77,6 +77,7 @@ Public Class BthRadio
 
                 Exit While
             End If
+            Threading.Thread.Sleep(1000)
             Math.Max(Threading.Interlocked.Increment(t), t - 1)
         End While
         Return IsEnabled()
@@ -99,6 +100,7 @@ Public Class BthRadio
 
                 Exit While
             End If
+            Threading.Thread.Sleep(1000)
             Math.Max(Threading.Interlocked.Increment(t), t - 1)
         End While
         Return Not IsEnabled()
