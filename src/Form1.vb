@@ -8,6 +8,8 @@ Imports System.ComponentModel
 Imports System.Globalization
 Imports System.IO
 Imports System.Media
+Imports System.Security
+Imports System.IO.Ports
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
