@@ -102,19 +102,19 @@ Partial Public Class Form1
                     ' waveOutSetVolume packs left volume in the low word and right in the high
                     ' word, each out of &HFFFF. The modes step by &H3333, or 20%: Low 20%, Normal
                     ' 40%, Medium 60%, High 80%, Very High 100%, on both channels.
-                    waveOutSetVolume(IntPtr.Zero, &H66666666)
+                    waveOutSetVolume(IntPtr.Zero, Volumes.NORMAL)
                 Case "Low"
                     RingerObj.SetRingerOn()
-                    waveOutSetVolume(IntPtr.Zero, &H33333333)
+                    waveOutSetVolume(IntPtr.Zero, Volumes.LOW)
                 Case "Medium"
                     RingerObj.SetRingerOn()
-                    waveOutSetVolume(IntPtr.Zero, &H99999999)
+                    waveOutSetVolume(IntPtr.Zero, Volumes.MEDIUM)
                 Case "High"
                     RingerObj.SetRingerOn()
-                    waveOutSetVolume(IntPtr.Zero, &HCCCCCCCC)
+                    waveOutSetVolume(IntPtr.Zero, Volumes.HIGH)
                 Case "Very High"
                     RingerObj.SetRingerOn()
-                    waveOutSetVolume(IntPtr.Zero, &HFFFFFFFF)
+                    waveOutSetVolume(IntPtr.Zero, Volumes.VERY_HIGH)
                 Case "BT Off"
                     BthRadio.DisableRadio()
                 Case "BT On"
