@@ -177,77 +177,77 @@ Partial Public Class Form1
                         ' which time and mode boxes belong to which day boxes.
                         If ComboBox2.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox2.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox2.Text) Then
                             NMode = ComboBox1.Text
                             GoTo Exithandler
                         ElseIf ComboBox3.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "1" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox3.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox3.Text) Then
                             NMode = ComboBox4.Text
                             GoTo Exithandler
                         ElseIf ComboBox5.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "2" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox5.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox5.Text) Then
                             NMode = ComboBox6.Text
                             GoTo Exithandler
                         ElseIf ComboBox7.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "5" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox7.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox7.Text) Then
                             NMode = ComboBox8.Text
                             GoTo Exithandler
                         ElseIf ComboBox9.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "4" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox9.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox9.Text) Then
                             NMode = ComboBox10.Text
                             GoTo Exithandler
                         ElseIf ComboBox11.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "3" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox11.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox11.Text) Then
                             NMode = ComboBox12.Text
                             GoTo Exithandler
                         ElseIf ComboBox13.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "8" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox13.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox13.Text) Then
                             NMode = ComboBox14.Text
                             GoTo Exithandler
                         ElseIf ComboBox15.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "7" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox15.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox15.Text) Then
                             NMode = ComboBox16.Text
                             GoTo Exithandler
                         ElseIf ComboBox17.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "6" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox17.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox17.Text) Then
                             NMode = ComboBox18.Text
                             GoTo Exithandler
                         ElseIf ComboBox19.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "11" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox19.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox19.Text) Then
                             NMode = ComboBox20.Text
                             GoTo Exithandler
                         ElseIf ComboBox21.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "10" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox21.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox21.Text) Then
                             NMode = ComboBox22.Text
                             GoTo Exithandler
                         ElseIf ComboBox23.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "9" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox23.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox23.Text) Then
                             NMode = ComboBox24.Text
                             GoTo Exithandler
                         ElseIf ComboBox25.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "14" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox25.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox25.Text) Then
                             NMode = ComboBox26.Text
                             GoTo Exithandler
                         ElseIf ComboBox27.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "13" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox27.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox27.Text) Then
                             NMode = ComboBox28.Text
                             GoTo Exithandler
                         ElseIf ComboBox29.Text <> Nothing AndAlso _
                             (ScheduleDate.DayOfWeek.ToString() & "12" = ch.Name And _
-                            ScheduleDate.ToShortTimeString() = ComboBox29.Text = True) Then
+                            ScheduleDate.ToShortTimeString() = ComboBox29.Text) Then
                             NMode = ComboBox30.Text
                             GoTo Exithandler
                         End If
