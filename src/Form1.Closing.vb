@@ -25,7 +25,7 @@ Partial Public Class Form1
             ini.WriteLine(CHB.CheckState)
         Next
         For Each CBX As ComboBox In CMBX
-            ini.WriteLine(CBX.Text.ToString)
+            ini.WriteLine(CBX.Text)
         Next
         ini.Close()
         Dim TNow As DateTime = Now
@@ -144,7 +144,7 @@ SomethingFound:
         End If
         Cursor.Current = Cursors.Default
     End Sub
-    Private Sub MenuItem12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
+    Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
         Dim p As New PhoneRadio
         p.SwitchOn()
     End Sub
