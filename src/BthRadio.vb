@@ -78,7 +78,7 @@ Public Class BthRadio
                 Exit While
             End If
             Threading.Thread.Sleep(1000)
-            Math.Max(Threading.Interlocked.Increment(t), t - 1)
+            t += 1
         End While
         Return IsEnabled()
     End Function
@@ -101,7 +101,7 @@ Public Class BthRadio
                 Exit While
             End If
             Threading.Thread.Sleep(1000)
-            Math.Max(Threading.Interlocked.Increment(t), t - 1)
+            t += 1
         End While
         Return Not IsEnabled()
     End Function

@@ -91,7 +91,7 @@ Friend Class GPRS
         Dim i As Integer = 0
         Do While i < ConnectionArray.Length
             RasHangUp(ConnectionArray(i).hrasconn)
-            System.Threading.Interlocked.Increment(i)
+            i += 1
         Loop
     End Sub
     Public Shared Sub OpenConnection()
