@@ -18,7 +18,7 @@ Public Class BthRadio
     ''' Checked once when the class loads: the presence of either SDK library selects the Widcomm
     ''' path for every call.
     ''' </summary>
-    Public Shared IsWidcomm As Boolean = If((File.Exists("Windows\BtSdkCE50.dll") OrElse File.Exists("Windows\BtSdkCE30.dll")), 1, 0)
+    Public Shared IsWidcomm As Boolean = File.Exists("Windows\BtSdkCE50.dll") OrElse File.Exists("Windows\BtSdkCE30.dll")
     Public Shared IsMicrosoft As Boolean = Not IsWidcomm
 #End Region
 
@@ -42,16 +42,16 @@ Public Class BthRadio
 
         If IsMicrosoft Then
             Dim nRet As Integer = BthRadio.BthGetMode(d)
-            ' A nonzero return means the call failed; a mode below 1 is RadioOff, so Connectable
-            ' and Discoverable both count as on.
-            If nRet <> 0 OrElse d < 1 Then
+            ' A nonzero return means the call failed; a mode below Connectable is RadioOff, so
+            ' Connectable and Discoverable both count as on.
+            If nRet <> 0 OrElse d < RadioMode.Connectable Then
                 Return False
             End If
             Return True
         End If
 
-        Dim hwnd As IntPtr = Win32.FindWindow("WCE_BTTRAY", Nothing)
-        Dim msgId As UInteger = Win32.RegisterWindowMessage("WIDCOMM_WM_GETSTACKSTATUS")
+        Dim hwnd As Integer = Win32.FindWindow("WCE_BTTRAY", Nothing)
+        Dim msgId As Integer = Win32.RegisterWindowMessage("WIDCOMM_WM_GETSTACKSTATUS")
         ' Only bit 0 of the tray's status reply is read as the on/off flag.
         Dim ret As Integer = Win32.SendMessage(hwnd, msgId, 0, 0) And 1
         If ret = 0 Then Return False
@@ -65,7 +65,7 @@ Public Class BthRadio
             Return nRet = 0
         End If
 
-        Dim msgId As UInteger = Win32.RegisterWindowMessage("WIDCOMM_WM_SETSTACKCONFIG")
+        Dim msgId As Integer = Win32.RegisterWindowMessage("WIDCOMM_WM_SETSTACKCONFIG")
         Dim ret As Integer = Win32.SendMessage(Win32.FindWindow("WCE_BTTRAY", Nothing), msgId, 1, 1)
         If ret = 0 Then Return False
 
@@ -89,7 +89,7 @@ Public Class BthRadio
             Return nRet = 0
         End If
 
-        Dim msgId As UInteger = Win32.RegisterWindowMessage("WIDCOMM_WM_SETSTACKCONFIG")
+        Dim msgId As Integer = Win32.RegisterWindowMessage("WIDCOMM_WM_SETSTACKCONFIG")
         Dim ret As Integer = Win32.SendMessage(Win32.FindWindow("WCE_BTTRAY", Nothing), msgId, 0, 0)
         If ret = 0 Then Return False
         ' Switching off waits less than switching on.
