@@ -18,7 +18,7 @@ Module Module1
     Public Declare Function KernelIoControl Lib "Coredll.dll" (ByVal dwIoControlCode As Integer, ByVal lpInBuf As IntPtr, ByVal nInBufSize As Integer, ByVal lpOutBuf As IntPtr, ByVal nOutBufSize As Integer, ByRef lpBytesReturned As Integer) As Integer
     Public Sub Main(ByVal args() As String)
         ' Arguments are matched exactly and case-sensitively. Unknown ones are ignored.
-        If args Is Nothing = False AndAlso args.Length > 0 Then
+        If Not args Is Nothing AndAlso args.Length > 0 Then
             Dim s As String
             For Each s In args
                 If s = "StartUp" Then StartupStart = True
